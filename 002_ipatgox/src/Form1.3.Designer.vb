@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonBF10 As Button
+    Friend WithEvents ButtonBT10 As Button
+    Friend WithEvents ButtonBF09 As Button
+    Friend WithEvents ButtonBT09 As Button
+    Friend WithEvents ButtonBF08 As Button
+    Friend WithEvents ButtonBT08 As Button
+    Friend WithEvents ButtonBF07 As Button
+    Friend WithEvents ButtonBT07 As Button
+    Friend WithEvents ButtonBF06 As Button
+    Friend WithEvents ButtonBT06 As Button
+    Friend WithEvents ButtonBF05 As Button
+    Friend WithEvents ButtonBT05 As Button
+    Friend WithEvents ButtonBF04 As Button
+    Friend WithEvents ButtonBT04 As Button
+    Friend WithEvents ButtonBF03 As Button
+    Friend WithEvents ButtonBT03 As Button
+    Friend WithEvents ButtonBF02 As Button
+    Friend WithEvents ButtonBT02 As Button
+    Friend WithEvents ButtonBF01 As Button
+    Friend WithEvents ButtonBT01 As Button
+    Friend WithEvents ButtonCF12 As Button
+    Friend WithEvents ButtonCT12 As Button
+    Friend WithEvents ButtonCF11 As Button
+    Friend WithEvents ButtonCT11 As Button
+    Friend WithEvents ButtonCF10 As Button
+    Friend WithEvents ButtonCT10 As Button
+    Friend WithEvents ButtonCF09 As Button
+    Friend WithEvents ButtonCT09 As Button
+    Friend WithEvents ButtonCF08 As Button
+    Friend WithEvents ButtonCT08 As Button
+    Friend WithEvents ButtonCF07 As Button
+    Friend WithEvents ButtonCT07 As Button
+    Friend WithEvents ButtonCF06 As Button
+    Friend WithEvents ButtonCT06 As Button
+    Friend WithEvents ButtonCF05 As Button
+    Friend WithEvents ButtonCT05 As Button
+    Friend WithEvents ButtonCF04 As Button
+    Friend WithEvents ButtonCT04 As Button
+    Friend WithEvents ButtonCF03 As Button
+    Friend WithEvents ButtonCT03 As Button
+    Friend WithEvents ButtonCF02 As Button
+    Friend WithEvents ButtonCT02 As Button
+    Friend WithEvents ButtonCF01 As Button
+    Friend WithEvents ButtonCT01 As Button
+    Friend WithEvents CTextBox12 As TextBox
+    Friend WithEvents CTextBox11 As TextBox
+    Friend WithEvents CTextBox10 As TextBox
+    Friend WithEvents CTextBox09 As TextBox
+    Friend WithEvents CTextBox08 As TextBox
+    Friend WithEvents CTextBox07 As TextBox
+    Friend WithEvents CTextBox06 As TextBox
+End Class
