@@ -4,39 +4,6 @@ Imports System.IO
 Public Class Form1
 
     ''' <summary>
-    ''' INIファイルから情報を取得するWindowAPI
-    ''' </summary>
-    ''' <param name="lpApplicationName">iniファイルのセクション名</param>
-    ''' <param name="lpKeyName">iniファイルのキー名</param>
-    ''' <param name="lpDefault">取得できなかった場合の初期値</param>
-    ''' <param name="lpReturnedString">取得した文字列のコピー先</param>
-    ''' <param name="nSize">lpReturnedStringに用意した長さ</param>
-    ''' <param name="lpFileName">対象のiniファイルのパス</param>
-    ''' <returns>関数が成功した場合、返される文字列の長さ</returns>
-    Public Declare Function GetPrivateProfileString Lib "kernel32" Alias _
-    "GetPrivateProfileStringA" (ByVal lpApplicationName As String, _
-    ByVal lpKeyName As String, _
-    ByVal lpDefault As String, _
-    ByVal lpReturnedString As String, _
-    ByVal nSize As Integer, _
-    ByVal lpFileName As String) As Integer
-
-    ''' <summary>
-    ''' INIファイルに情報を書き込むWindowAPI
-    ''' </summary>
-    ''' <param name="lpApplicationName">iniファイルのセクション名</param>
-    ''' <param name="lpKeyName">iniファイルのキー名</param>
-    ''' <param name="lpString">書込む値</param>
-    ''' <param name="lpFileName">対象のiniファイルのパス</param>
-    Public Declare Function WritePrivateProfileString Lib "kernel32" Alias _
-     "WritePrivateProfileStringA" ( _
-      ByVal lpApplicationName As String, _
-      ByVal lpKeyName As String, _
-      ByVal lpString As String, _
-      ByVal lpFileName As String) As Integer
-
-
-    ''' <summary>
     ''' フォームロード時にiniファイルからの入力値読込処理を呼ぶ
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

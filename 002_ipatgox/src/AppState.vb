@@ -6,10 +6,10 @@ Module AppState
         Public Tousu As Integer
         Public TotalHyousuA As Integer
         Public TotalHyousuB As Integer
-        Public AxisNumber As Integer
+        Public Jiku_No As Integer
         Public Jiku_Ninki As Integer
-        Public AxisSurcharge As Double
-        Public Horses() As HorseInfo
+        Public Jiku_Kajo As Double
+        Public uma() As HorseInfo
     End Structure
 
     Public Structure HorseInfo

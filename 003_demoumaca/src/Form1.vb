@@ -6,17 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class Form1
 
-    Public Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String,
-                                                                                                     ByVal lpKeyName As String,
-                                                                                                     ByVal lpDefault As String,
-                                                                                                     ByVal lpReturnedString As String,
-                                                                                                     ByVal nSize As Integer,
-                                                                                                     ByVal lpFileName As String) As Integer
-    Public Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String,
-                                                                                                         ByVal lpKeyName As String,
-                                                                                                         ByVal lpString As String,
-                                                                                                         ByVal lpFileName As String) As Integer
-
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Call IniRead()
