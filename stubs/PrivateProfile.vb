@@ -49,9 +49,13 @@ Module PrivateProfile
         Return 1
     End Function
 
+    ''' <summary>The file's lines, or none when it can't be read.</summary>
     Private Function ReadProfile(ByVal path As String) As List(Of String)
-        If Not System.IO.File.Exists(path) Then Return New List(Of String)
-        Return New List(Of String)(System.IO.File.ReadAllLines(path, System.Text.Encoding.Default))
+        Try
+            Return New List(Of String)(System.IO.File.ReadAllLines(path, System.Text.Encoding.Default))
+        Catch ex As System.IO.IOException
+            Return New List(Of String)
+        End Try
     End Function
 
     Private Function IsSection(ByVal line As String, ByVal name As String) As Boolean

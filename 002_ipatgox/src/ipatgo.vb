@@ -16,11 +16,11 @@ Module ipatgo
             psi.Arguments = "data " & Inet.InetID & " " & Inet.UserNo & " " & Inet.PassNo & " " & Inet.ParsNo & " " & vd
         Else
             ' For non-IPAT accounts the bet data goes through VoteData.txt. The file is
-            ' overwritten each call.
+            ' overwritten each call, and its path goes in double quotes so that it stays one argument.
             Dim stw As New System.IO.StreamWriter(Application.StartupPath & "\VoteData.txt", False, System.Text.Encoding.Default)
             stw.WriteLine(vd)
             stw.Close()
-            psi.Arguments = "file " & Umaca.CardNo & " " & Umaca.BirthDay & " " & Umaca.PassNo & " " & "9999" & " " & Application.StartupPath & "\VoteData.txt"
+            psi.Arguments = "file " & Umaca.CardNo & " " & Umaca.BirthDay & " " & Umaca.PassNo & " " & "9999" & " " & """" & Application.StartupPath & "\VoteData.txt" & """"
         End If
         'ipatgoを実行する
         Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(psi)
