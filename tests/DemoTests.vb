@@ -127,18 +127,22 @@ Public Class DemoTests
     End Sub
 
     <Fact>
-    Public Sub History_OpensForm2_WithTheLatestTodaysOrYesterdaysBets()
+    Public Sub History_OpensForm2_WithTheLastReceiptsTodaysOrYesterdaysBets()
         Dim form As Global.demo.Form1 = LoggedIn("10000")
         FillVote(form, "TOKYO", "1", "TANSYO", "05", "100")
         Press(form.Button_Data, DialogResult.OK)
-        FillVote(form, "KOKURA", "12", "FUKUSYO", "07", "200")
-        Press(form.Button_Data, DialogResult.OK)
+        ' One receipt of two bets, voted from a file.
+        Dim day As String = Date.Today.ToString("yyyyMMdd")
+        form.TextBox_File.Text = Path.GetTempFileName()
+        File.WriteAllLines(form.TextBox_File.Text, {day & ",KOKURA,12,FUKUSYO,NORMAL,,07,200", day & ",HANSHIN,11,UMAREN,NORMAL,,03-08,300"})
+        Press(form.Button_File, DialogResult.OK)
         ' A bet accepted yesterday, as the stand-in would have recorded it then.
         Dim yesterday As String = Date.Today.AddDays(-1).ToString("yyyyMMdd")
         File.AppendAllText(Path.Combine(Folder, "ledger.csv"), yesterday & "120000," & form.TextBox_InetID.Text & "/12345678,BET,300,0001," & yesterday & ",KYOTO,9,WIDE,NORMAL,,01-02,300" & vbLf)
 
-        Assert.Equal({"最終受付分", "1|KOKURA 12R|FUKUSYO NORMAL|07|1組|200円|確定前"}, History(form, form.Radio_latest))
-        Assert.Equal({"当日分", "1|TOKYO 1R|TANSYO NORMAL|05|1組|100円|確定前", "1|KOKURA 12R|FUKUSYO NORMAL|07|1組|200円|確定前"}, History(form, form.Radio_today))
+        Dim receipt As String() = {"1|KOKURA 12R|FUKUSYO NORMAL|07|1組|200円|確定前", "2|HANSHIN 11R|UMAREN NORMAL|03-08|1組|300円|確定前"}
+        Assert.Equal({"最終受付分"}.Concat(receipt), History(form, form.Radio_latest))
+        Assert.Equal({"当日分", "1|TOKYO 1R|TANSYO NORMAL|05|1組|100円|確定前"}.Concat(receipt), History(form, form.Radio_today))
         Assert.Equal({"前日分", "1|KYOTO 9R|WIDE NORMAL|01-02|1組|300円|確定前"}, History(form, form.Radio_before))
         form.Close()
     End Sub

@@ -104,18 +104,20 @@ Module Ipatgo
 
     ''' <summary>
     ''' result.csv in Shift-JIS: receipt, count within it, race, bet type, numbers, combinations,
-    ''' amount, result code (1: not yet settled). Each record counts as one combination.
+    ''' amount, result code (1: not yet settled). Each record counts as one combination. --latest
+    ''' writes every bet of the day's last receipt, in order; --before yesterday's bets; else today's.
     ''' </summary>
     Sub WriteHistory(ByVal entries As List(Of Entry), ByVal options As String())
         Dim day As Date = If(options.Contains("--before"), Date.Today.AddDays(-1), Date.Today)
+        Dim bets As List(Of Entry) = entries.Where(Function(o) o.Kind = "BET" AndAlso o.Time.Date = day).ToList()
+        If options.Contains("--latest") AndAlso bets.Count > 0 Then bets = bets.Where(Function(o) o.Receipt = bets.Last().Receipt).ToList()
         Dim counts As New Dictionary(Of String, Integer)
         Dim lines As New List(Of String)
-        For Each en As Entry In entries.Where(Function(o) o.Kind = "BET" AndAlso o.Time.Date = day)
+        For Each en As Entry In bets
             counts(en.Receipt) = If(counts.ContainsKey(en.Receipt), counts(en.Receipt), 0) + 1
             Dim r As String() = en.Record
             lines.Add(String.Join(",", en.Receipt, counts(en.Receipt), r(1) & " " & r(2) & "R", r(3) & " " & r(4), r(6), 1, en.Amount, 1))
         Next
-        If options.Contains("--latest") AndAlso lines.Count > 0 Then lines = lines.Skip(lines.Count - 1).ToList()
         System.IO.File.WriteAllLines(System.IO.Path.Combine(Folder, "result.csv"), lines, System.Text.Encoding.GetEncoding(932))
     End Sub
 
