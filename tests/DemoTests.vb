@@ -69,6 +69,7 @@ Public Class DemoTests
         form.Radio_before.Checked = True
         Press(form.Button_End)
         Assert.True(form.IsDisposed)
+        Assert.Empty(File.ReadAllLines(Path.Combine(Folder, "demo.ini")).Intersect({"InetID=INET01", "UserNo=11112222", "PassNo=3333", "ParsNo=4444"}))
 
         form = Open()
         Assert.Equal({"INET01", "11112222", "3333", "4444"}, {form.TextBox_InetID.Text, form.TextBox_UserNo.Text, form.TextBox_PassNo.Text, form.TextBox_ParsNo.Text})
@@ -106,6 +107,9 @@ Public Class DemoTests
     Public Sub DataVote_TakesTheBetFromTheLimit()
         Dim form As Global.demo.Form1 = LoggedIn("10000")
         FillVote(form, "TOKYO", "1", "TANSYO", "05", "100")
+        form.TextBox_Kaisaibi.Text = Date.Today.ToString("yyyy/MM/dd")
+        Assert.Equal({"開催年月日をyyyymmddの形で入力してください"}, Press(form.Button_Data))
+        form.TextBox_Kaisaibi.Text = Date.Today.ToString("yyyyMMdd")
         Dim said As List(Of String) = Press(form.Button_Data, DialogResult.OK)
         Assert.StartsWith("投票データ【 " & Date.Today.ToString("yyyyMMdd") & ",TOKYO,1,TANSYO,NORMAL,,05,100 】", said(0))
         Assert.Equal("投票処理を実行しました", said(1))

@@ -1,5 +1,6 @@
 Imports System.Runtime.InteropServices
 Imports System.IO
+Imports System.Security.Cryptography
 
 Public Class Form1
 
@@ -91,6 +92,7 @@ Public Class Form1
         Else
             MsgBox("即パット入金処理にエラーがありました")
         End If
+        pro.Close()
 
     End Sub
 
@@ -147,6 +149,7 @@ Public Class Form1
         Else
             MsgBox("即パット出金処理にエラーがありました")
         End If
+        pro.Close()
 
     End Sub
 
@@ -167,6 +170,12 @@ Public Class Form1
             Exit Sub
         End If
 
+        '開催年月日はyyyymmdd（区切りなし）の日付であること
+        Dim kaisaibi As DateTime
+        If DateTime.TryParseExact(Me.TextBox_Kaisaibi.Text, "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, kaisaibi) = False Then
+            MsgBox("開催年月日をyyyymmddの形で入力してください")
+            Exit Sub
+        End If
 
         'arg作成
         Dim arg1 As Object
@@ -184,7 +193,7 @@ Public Class Form1
 
         '投票確認メッセージ
         If 1 = MsgBox("投票データ【 " & arg1 & " 】" & ControlChars.CrLf & ControlChars.CrLf & _
-                      "投票対象は" & DateTime.Parse(Format(CType(Me.TextBox_Kaisaibi.Text, Integer), "0000/00/00")).ToString("dddd") & "です" _
+                      "投票対象は" & kaisaibi.ToString("dddd") & "です" _
                       & ControlChars.CrLf & ControlChars.CrLf & "投票しますか？" _
                       , MsgBoxStyle.OkCancel) Then
 
@@ -209,6 +218,7 @@ Public Class Form1
             Else
                 MsgBox("投票中にエラーがありました")
             End If
+            pro.Close()
         End If
 
     End Sub
@@ -275,6 +285,7 @@ Public Class Form1
         Else
             MsgBox("投票中にエラーがありました")
         End If
+        pro.Close()
 
     End Sub
 
@@ -341,6 +352,7 @@ Public Class Form1
         Else
             MsgBox("購入状況を取得中にエラーがありました")
         End If
+        pro.Close()
 
     End Sub
 
@@ -412,16 +424,16 @@ Public Class Form1
 
         ' ini ファイルから相当するキー名の値を読込 ----------------------------------------------------------------------------------------
         result = GetPrivateProfileString("IpatLogin", "InetID", Nothing, buf, buf.Length, filepath)
-        Me.TextBox_InetID.Text = buf.Substring(0, buf.IndexOf(vbNullChar))
+        Me.TextBox_InetID.Text = Unprotect(buf.Substring(0, buf.IndexOf(vbNullChar)))
 
         result = GetPrivateProfileString("IpatLogin", "UserNo", Nothing, buf, buf.Length, filepath)
-        Me.TextBox_UserNo.Text = buf.Substring(0, buf.IndexOf(vbNullChar))
+        Me.TextBox_UserNo.Text = Unprotect(buf.Substring(0, buf.IndexOf(vbNullChar)))
 
         result = GetPrivateProfileString("IpatLogin", "PassNo", Nothing, buf, buf.Length, filepath)
-        Me.TextBox_PassNo.Text = buf.Substring(0, buf.IndexOf(vbNullChar))
+        Me.TextBox_PassNo.Text = Unprotect(buf.Substring(0, buf.IndexOf(vbNullChar)))
 
         result = GetPrivateProfileString("IpatLogin", "ParsNo", Nothing, buf, buf.Length, filepath)
-        Me.TextBox_ParsNo.Text = buf.Substring(0, buf.IndexOf(vbNullChar))
+        Me.TextBox_ParsNo.Text = Unprotect(buf.Substring(0, buf.IndexOf(vbNullChar)))
 
         result = GetPrivateProfileString("IpatLogin", "hide", Nothing, buf, buf.Length, filepath)
         If buf.Substring(0, buf.IndexOf(vbNullChar)) = "True" Then
@@ -507,6 +519,26 @@ Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' IPATログイン情報をこのWindowsユーザーの鍵で暗号化する（iniに平文で残さない）
+    ''' </summary>
+    Private Function Protect(ByVal text As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(text), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' Protectで暗号化した値を戻す（以前に平文で保存された値はそのまま）
+    ''' </summary>
+    Private Function Unprotect(ByVal text As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(text), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return text
+        Catch ex As CryptographicException
+            Return text
+        End Try
+    End Function
+
+    ''' <summary>
     ''' 最後に閉じてデータを保存する
     ''' </summary>
     Private Sub Button_End_Click(sender As System.Object, e As System.EventArgs) Handles Button_End.Click
@@ -519,10 +551,10 @@ Public Class Form1
         Dim filepath As String = Application.StartupPath() & "\demo.ini"
 
         ' ini ファイルに値を設定 ----------------------------------------------------------------------------------------
-        result = WritePrivateProfileString("IpatLogin", "InetID", Me.TextBox_InetID.Text, filepath)
-        result = WritePrivateProfileString("IpatLogin", "UserNo", Me.TextBox_UserNo.Text, filepath)
-        result = WritePrivateProfileString("IpatLogin", "PassNo", Me.TextBox_PassNo.Text, filepath)
-        result = WritePrivateProfileString("IpatLogin", "ParsNo", Me.TextBox_ParsNo.Text, filepath)
+        result = WritePrivateProfileString("IpatLogin", "InetID", Protect(Me.TextBox_InetID.Text), filepath)
+        result = WritePrivateProfileString("IpatLogin", "UserNo", Protect(Me.TextBox_UserNo.Text), filepath)
+        result = WritePrivateProfileString("IpatLogin", "PassNo", Protect(Me.TextBox_PassNo.Text), filepath)
+        result = WritePrivateProfileString("IpatLogin", "ParsNo", Protect(Me.TextBox_ParsNo.Text), filepath)
         result = WritePrivateProfileString("IpatLogin", "hide", Me.CheckBox_IPATID_hide.Checked, filepath)
 
         result = WritePrivateProfileString("VoteData", "Kaisaibi", Me.TextBox_Kaisaibi.Text, filepath)
@@ -600,8 +632,10 @@ Public Class Form1
         '終了コード確認    
         If pro.ExitCode <> 0 Then
             MsgBox("投票履歴を照会にエラーがありました")
+            pro.Close()
             Exit Sub
         End If
+        pro.Close()
 
         'resultダイアログ表示
         form2.ShowDialog()
@@ -627,7 +661,8 @@ Public Class Form1
         '起動するプロセスのウィンドウを表示しない
         p.StartInfo.CreateNoWindow = True
 
-        'コマンドラインを指定
+        'コマンドラインを指定（ipatgo.exeはこのプログラムのフォルダから探す）
+        p.StartInfo.WorkingDirectory = Application.StartupPath
         p.StartInfo.Arguments = "/c ipatgo.exe version"
         p.Start()
 

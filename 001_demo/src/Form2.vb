@@ -21,16 +21,19 @@ Public Class Form2
         ' Code page 932 is Shift-JIS, so the CSV must be saved in that encoding. A missing file
         ' throws here and the form does not finish loading.
         Dim parser As New TextFieldParser(strFileName, System.Text.Encoding.GetEncoding(932))
-        parser.Delimiters = New String() {","}
-        ' An empty file leaves the grid with headers and no rows.
-        Do Until parser.EndOfData
-            ' フィールドを読み込み
-            Dim flds As String() = parser.ReadFields()
-            ' データを格納
-            ar.Add(flds)
-        Loop
-
-        parser.Close()
+        Try
+            parser.Delimiters = New String() {","}
+            ' An empty file leaves the grid with headers and no rows.
+            Do Until parser.EndOfData
+                ' フィールドを読み込み
+                Dim flds As String() = parser.ReadFields()
+                ' データを格納
+                ar.Add(flds)
+            Loop
+        Finally
+            ' A malformed line throws above; the file is closed all the same.
+            parser.Close()
+        End Try
 
         'DataGridViewに表示するためにDataTable(dts)に書き換える 
         Dim dts As New DataTable()
