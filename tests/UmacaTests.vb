@@ -24,6 +24,7 @@ Public Class UmacaTests
         form.CheckBox_WIN5_Option.Checked = True
         Press(form.Button_End)
         Assert.True(form.IsDisposed)
+        Assert.Empty(File.ReadAllLines(Path.Combine(Folder, "demo_umaca.ini")).Intersect({"CardNo=" & card, "BirthDay=19800101", "PassNo=1234"}))
 
         form = New Global.demo_umaca.Form1()
         form.Show()

@@ -1,7 +1,8 @@
 Imports System.IO
+Imports System.Security.Cryptography
 
 ''' <summary>
-''' Form that keeps card details in demo_umaca.ini and runs ipatgo.exe in file, stat and version
+''' Form that keeps card details, encrypted, in demo_umaca.ini and runs ipatgo.exe in file, stat and version
 ''' modes.
 ''' </summary>
 Public Class Form1
@@ -59,6 +60,7 @@ Public Class Form1
         Else
             MsgBox("投票中にエラーがありました")
         End If
+        proc.Close()
 
     End Sub
 
@@ -103,6 +105,7 @@ Public Class Form1
         Else
             MsgBox("購入状況を取得中にエラーがありました")
         End If
+        proc.Close()
     End Sub
 
     '購入状況を照会
@@ -136,12 +139,12 @@ Public Class Form1
         Dim path As String = Application.StartupPath + "\demo_umaca.ini"
 
         i = GetPrivateProfileString("UmacaCard", "CardNo", Nothing, RtnStr, RtnStr.Length, path)
-        TextBox_CardNo.Text = RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))
+        TextBox_CardNo.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
         i = GetPrivateProfileString("UmacaCard", "BirthDay", Nothing, RtnStr, RtnStr.Length, path)
-        TextBox_BirthDay.Text = RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))
+        TextBox_BirthDay.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
 
         i = GetPrivateProfileString("UmacaCard", "PassNo", Nothing, RtnStr, RtnStr.Length, path)
-        TextBox_PassNo.Text = RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))
+        TextBox_PassNo.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
 
         'WIN5オプション指定
         i = GetPrivateProfileString("VoteFile", "WIN5Option", Nothing, RtnStr, RtnStr.Length, path)
@@ -156,15 +159,35 @@ Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Encrypts a card detail with the Windows user's key, so that the ini holds no plain text.
+    ''' </summary>
+    Private Function Protect(ByVal text As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(text), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' Decrypts what Protect wrote. A value saved in plain text before comes back as it is.
+    ''' </summary>
+    Private Function Unprotect(ByVal text As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(text), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return text
+        Catch ex As CryptographicException
+            Return text
+        End Try
+    End Function
+
     Private Sub Button_End_Click(sender As Object, e As EventArgs) Handles Button_End.Click
 
         Dim i As Integer
         Dim path As String = Application.StartupPath + "\demo_umaca.ini"
 
         ' Settings are saved only here, so closing the form any other way keeps the old file.
-        i = WritePrivateProfileString("UmacaCard", "CardNo", TextBox_CardNo.Text, path)
-        i = WritePrivateProfileString("UmacaCard", "BirthDay", TextBox_BirthDay.Text, path)
-        i = WritePrivateProfileString("UmacaCard", "PassNo", TextBox_PassNo.Text, path)
+        i = WritePrivateProfileString("UmacaCard", "CardNo", Protect(TextBox_CardNo.Text), path)
+        i = WritePrivateProfileString("UmacaCard", "BirthDay", Protect(TextBox_BirthDay.Text), path)
+        i = WritePrivateProfileString("UmacaCard", "PassNo", Protect(TextBox_PassNo.Text), path)
 
         'JRA WIN5オプション
         i = WritePrivateProfileString("VoteFile", "WIN5Option", CheckBox_WIN5_Option.Checked, path)
@@ -182,8 +205,9 @@ Public Class Form1
         p.StartInfo.RedirectStandardOutput = True
         p.StartInfo.RedirectStandardInput = False
         p.StartInfo.CreateNoWindow = True
-        ' cmd looks for ipatgo.exe in the working directory and PATH, not in
-        ' Application.StartupPath as the other calls do.
+        ' cmd looks for ipatgo.exe in the working directory first, which is set to
+        ' Application.StartupPath, where the other calls find it.
+        p.StartInfo.WorkingDirectory = Application.StartupPath
         p.StartInfo.Arguments = "/c ipatgo.exe version"
         p.Start()
         ' Output is read to the end before waiting, so the child cannot stall on a full output
