@@ -34,10 +34,12 @@ Namespace Global.AxJVDTLabLib
         End Function
 
         ''' <summary>
-        ''' Hands back the next record in buff and returns its length, or 0 once none is left.
+        ''' Hands back the next record in buff and returns its length, or 0 once none is left; -203,
+        ''' JV-Link's code for a read with nothing opened, when no open succeeded.
         ''' </summary>
         Public Function JVRead(ByRef buff As String, ByRef size As Integer, ByRef filename As String) As Integer
-            Dim record As String = If(reader Is Nothing, Nothing, reader.ReadLine())
+            If reader Is Nothing Then Return -203
+            Dim record As String = reader.ReadLine()
             buff = If(record, "")
             Return buff.Length
         End Function

@@ -57,7 +57,8 @@ Public Class IpatgoxTests
         IniFile.IniRead()
         Assert.Equal({"IPAT", "100", "100", "True"}, {Vote_Kouza, Vote_Tansyo, Vote_Fukusyo, DispGendogaku.ToString()})
         Dim written As String() = File.ReadAllLines(Path.Combine(Folder, "ipatgox.ini"))
-        Assert.Subset(New HashSet(Of String)(written), New HashSet(Of String) From {"[BetMoney]", "Tansyo=100", "Fukusyo=100", "DispGendogaku=True", "VoteKouza=IPAT", "InetID="})
+        Assert.Subset(New HashSet(Of String)(written), New HashSet(Of String) From {"[BetMoney]", "Tansyo=100", "Fukusyo=100", "DispGendogaku=True", "VoteKouza=IPAT"})
+        Assert.Contains(written, Function(l) l.StartsWith("InetID="))
     End Sub
 
     <Theory>
@@ -103,7 +104,11 @@ Public Class IpatgoxTests
         End Using
         Assert.Equal(If(shown = "", "", vbCrLf & shown), main.TextBoxGen.Text)
         Dim saved As String() = File.ReadAllLines(Path.Combine(Folder, "ipatgox.ini"))
-        Assert.Subset(New HashSet(Of String)(saved), New HashSet(Of String) From {"InetID=" & id, "CardNo=" & id, "Tansyo=200", "VoteKouza=" & If(ipat, "IPAT", "UMACA")})
+        Assert.Subset(New HashSet(Of String)(saved), New HashSet(Of String) From {"Tansyo=200", "VoteKouza=" & If(ipat, "IPAT", "UMACA")})
+        ' The login fields are kept encrypted, and read back as they were typed.
+        Assert.Empty(saved.Intersect({"InetID=" & id, "PassNo=1234", "ParsNo=9999", "CardNo=" & id, "BirthDay=12345678"}))
+        IniFile.IniRead()
+        Assert.Equal({id, "12345678", "1234", "9999", id, "12345678", "1234"}, {Inet.InetID, Inet.UserNo, Inet.PassNo, Inet.ParsNo, Umaca.CardNo, Umaca.BirthDay, Umaca.PassNo})
         Global.ipatgox.My.MyProject.Forms.Form1 = Nothing
     End Sub
 
@@ -158,8 +163,10 @@ Public Class IpatgoxTests
         Assert.Equal(Color.Cyan, form.TextBoxA01.BackColor)
         Assert.True(form.ButtonAT01.Enabled And form.ButtonAF01.Enabled)
 
+        ' With no records the open fails and every read returns an error code: the poll gives up.
         File.Delete(records)
-        Assert.False(CType(CallPrivate(form, "Odds_Get", Date.Now), Boolean))
+        Dim poll As Task(Of Object) = Task.Run(Function() CallPrivate(form, "Odds_Get", Date.Now))
+        Assert.True(poll.Wait(60000) AndAlso Not CBool(poll.Result))
         form.Dispose()
     End Sub
 
@@ -219,7 +226,7 @@ Public Class IpatgoxTests
         Directory.CreateDirectory(Path.GetDirectoryName(records))
         File.WriteAllLines(records, {"O11"})
         Click(form.EndButton)
-        Assert.Equal(0, form.AxJVLink1.JVRead("", 0, ""))
+        Assert.Equal(-203, form.AxJVLink1.JVRead("", 0, ""))
         Assert.True(form.IsDisposed)
     End Sub
 

@@ -82,6 +82,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(file) = False Then
             MsgBox("c:\pelrolix\ipatgo\ipatgo.exe" & vbCrLf & "が見つかりません")
             Application.Exit()
+            Exit Sub
         End If
 
 
@@ -394,9 +395,10 @@ Partial Public Class Form1
                             End If
                         End If
                     End If
-
-                    k = k + 1
                 End If
+
+                ' Every read counts, an error code too, so that a failed open ends the loop.
+                k = k + 1
 
                 ' After 11 counted reads without an "O11" record, the stream is closed and the
                 ' whole poll returns False. Races later in the array are not updated on this tick.

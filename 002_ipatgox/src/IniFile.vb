@@ -1,3 +1,5 @@
+Imports System.Security.Cryptography
+
 Module IniFile
 
     ''' <summary>
@@ -36,20 +38,20 @@ Module IniFile
             IniWrite()
         Else
             ret = GetPrivateProfileString("IpatLogin", "InetID", Nothing, str, str.Length, sPath)
-            Inet.InetID = str.Substring(0, str.IndexOf(vbNullChar))
+            Inet.InetID = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
             ret = GetPrivateProfileString("IpatLogin", "UserNo", Nothing, str, str.Length, sPath)
-            Inet.UserNo = str.Substring(0, str.IndexOf(vbNullChar))
+            Inet.UserNo = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
             ret = GetPrivateProfileString("IpatLogin", "PassNo", Nothing, str, str.Length, sPath)
-            Inet.PassNo = str.Substring(0, str.IndexOf(vbNullChar))
+            Inet.PassNo = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
             ret = GetPrivateProfileString("IpatLogin", "ParsNo", Nothing, str, str.Length, sPath)
-            Inet.ParsNo = str.Substring(0, str.IndexOf(vbNullChar))
+            Inet.ParsNo = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
 
             ret = GetPrivateProfileString("UmacaLogin", "CardNo", Nothing, str, str.Length, sPath)
-            Umaca.CardNo = str.Substring(0, str.IndexOf(vbNullChar))
+            Umaca.CardNo = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
             ret = GetPrivateProfileString("UmacaLogin", "BirthDay", Nothing, str, str.Length, sPath)
-            Umaca.BirthDay = str.Substring(0, str.IndexOf(vbNullChar))
+            Umaca.BirthDay = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
             ret = GetPrivateProfileString("UmacaLogin", "PassNo", Nothing, str, str.Length, sPath)
-            Umaca.PassNo = str.Substring(0, str.IndexOf(vbNullChar))
+            Umaca.PassNo = Unprotect(str.Substring(0, str.IndexOf(vbNullChar)))
 
             Dim amount As Integer
             ret = GetPrivateProfileString("BetMoney", "Tansyo", "100", str, str.Length, sPath)
@@ -86,21 +88,22 @@ Module IniFile
         Return False
     End Function
     ''' <summary>
-    ''' Writes every setting back, including all login fields, to the same file IniRead uses.
+    ''' Writes every setting back, including all login fields (encrypted with Protect), to the same
+    ''' file IniRead uses.
     ''' </summary>
     Sub IniWrite()
         Dim ret As Int32
         Dim sPath As String
         sPath = Application.StartupPath & "\ipatgox.ini"
 
-        ret = WritePrivateProfileString("IpatLogin", "InetID", Inet.InetID, sPath)
-        ret = WritePrivateProfileString("IpatLogin", "UserNo", Inet.UserNo, sPath)
-        ret = WritePrivateProfileString("IpatLogin", "PassNo", Inet.PassNo, sPath)
-        ret = WritePrivateProfileString("IpatLogin", "ParsNo", Inet.ParsNo, sPath)
+        ret = WritePrivateProfileString("IpatLogin", "InetID", Protect(Inet.InetID), sPath)
+        ret = WritePrivateProfileString("IpatLogin", "UserNo", Protect(Inet.UserNo), sPath)
+        ret = WritePrivateProfileString("IpatLogin", "PassNo", Protect(Inet.PassNo), sPath)
+        ret = WritePrivateProfileString("IpatLogin", "ParsNo", Protect(Inet.ParsNo), sPath)
 
-        ret = WritePrivateProfileString("UmacaLogin", "CardNo", Umaca.CardNo, sPath)
-        ret = WritePrivateProfileString("UmacaLogin", "BirthDay", Umaca.BirthDay, sPath)
-        ret = WritePrivateProfileString("UmacaLogin", "PassNo", Umaca.PassNo, sPath)
+        ret = WritePrivateProfileString("UmacaLogin", "CardNo", Protect(Umaca.CardNo), sPath)
+        ret = WritePrivateProfileString("UmacaLogin", "BirthDay", Protect(Umaca.BirthDay), sPath)
+        ret = WritePrivateProfileString("UmacaLogin", "PassNo", Protect(Umaca.PassNo), sPath)
 
         ret = WritePrivateProfileString("BetMoney", "Tansyo", Vote_Tansyo, sPath)
         ret = WritePrivateProfileString("BetMoney", "Fukusyo", Vote_Fukusyo, sPath)
@@ -109,4 +112,24 @@ Module IniFile
 
         ret = WritePrivateProfileString("System", "VoteKouza", Vote_Kouza, sPath)
     End Sub
+
+    ''' <summary>
+    ''' Encrypts a login field with the Windows user's key, so that the ini holds no plain text.
+    ''' </summary>
+    Private Function Protect(ByVal text As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(text), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' Decrypts what Protect wrote. A value saved in plain text before comes back as it is.
+    ''' </summary>
+    Private Function Unprotect(ByVal text As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(text), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return text
+        Catch ex As CryptographicException
+            Return text
+        End Try
+    End Function
 End Module

@@ -27,25 +27,28 @@ Module Server
 
         SR = New StreamReader(Application.StartupPath & "\Race_Today.txt", System.Text.Encoding.Default)
 
-        i = 0
-        Do Until SR.Peek() < 0 OrElse i >= Race.Length
-            Tmp = SR.ReadLine().Split(Sp)
+        Try
+            i = 0
+            Do Until SR.Peek() < 0 OrElse i >= Race.Length
+                Tmp = SR.ReadLine().Split(Sp)
 
-            ' Lines with fewer than seven fields are skipped and take no slot.
-            If Tmp.Length > 6 Then
-                Race(i).JoName = Tmp(2)
-                Race(i).RaceNo = Left(Tmp(3), 2)
-                ' Field 0 holds yyyyMMdd and field 4 holds HHmm, with seconds added as "00". Any
-                ' other shape throws, as does a non-numeric field 6.
-                Race(i).HassouTime = Date.ParseExact(Tmp(0) & Tmp(4) & "00", "yyyyMMddHHmmss", Nothing)
+                ' Lines with fewer than seven fields are skipped and take no slot.
+                If Tmp.Length > 6 Then
+                    Race(i).JoName = Tmp(2)
+                    Race(i).RaceNo = Left(Tmp(3), 2)
+                    ' Field 0 holds yyyyMMdd and field 4 holds HHmm, with seconds added as "00". Any
+                    ' other shape throws, as does a non-numeric field 6; the file is closed all the same.
+                    Race(i).HassouTime = Date.ParseExact(Tmp(0) & Tmp(4) & "00", "yyyyMMddHHmmss", Nothing)
 
-                Race(i).Tousu = CType(Tmp(6), Integer)
+                    Race(i).Tousu = CType(Tmp(6), Integer)
 
-                i = i + 1
-            End If
-        Loop
-        RaceCnt = i
-        SR.Close()
+                    i = i + 1
+                End If
+            Loop
+            RaceCnt = i
+        Finally
+            SR.Close()
+        End Try
 
     End Sub
 
@@ -97,6 +100,7 @@ Module Server
         Catch ex As System.Net.WebException
             Select Case CType(ex.Response, System.Net.HttpWebResponse).StatusCode
                 Case System.Net.HttpStatusCode.NotFound
+                    ex.Response.Close()
                     Return False
                 Case Else
                     Throw ex

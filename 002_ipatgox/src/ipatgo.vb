@@ -27,6 +27,7 @@ Module ipatgo
         p.WaitForExit()
 
         Vote_data = p.ExitCode
+        p.Close()
 
     End Function
 
@@ -66,8 +67,10 @@ Module ipatgo
         ' A nonzero exit code is returned as is, and ST is left unfilled.
         If p.ExitCode <> 0 Then
             Get_Stat = p.ExitCode
+            p.Close()
             Exit Function
         End If
+        p.Close()
 
         ' Non-IPAT accounts read bet_balance into the same limit_vote_amount field.
         If Vote_Kouza = "IPAT" Then
