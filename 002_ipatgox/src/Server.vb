@@ -37,7 +37,7 @@ Module Server
                     Race(i).JoName = Tmp(2)
                     Race(i).RaceNo = Left(Tmp(3), 2)
                     ' Field 0 holds yyyyMMdd and field 4 holds HHmm, with seconds added as "00". Any
-                    ' other shape throws, as does a non-numeric field 6; the file is closed all the same.
+                    ' other shape throws, as does a non-numeric field 6; Finally closes the file.
                     Race(i).HassouTime = Date.ParseExact(Tmp(0) & Tmp(4) & "00", "yyyyMMddHHmmss", Nothing)
 
                     Race(i).Tousu = CType(Tmp(6), Integer)

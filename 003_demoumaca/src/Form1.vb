@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Security.Cryptography
 
 ''' <summary>
-''' Form that keeps card details, encrypted, in demo_umaca.ini and runs ipatgo.exe in file, stat and version
-''' modes.
+''' Form that keeps card details, encrypted, in demo_umaca.ini and runs ipatgo.exe in file, stat
+''' and version modes.
 ''' </summary>
 Public Class Form1
 
