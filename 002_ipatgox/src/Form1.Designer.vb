@@ -110,18 +110,18 @@ Partial Class Form1
         Me.ButtonCT02 = New System.Windows.Forms.Button()
         Me.ButtonCF01 = New System.Windows.Forms.Button()
         Me.ButtonCT01 = New System.Windows.Forms.Button()
-        Me.CTextBox12 = New System.Windows.Forms.TextBox()
-        Me.CTextBox11 = New System.Windows.Forms.TextBox()
-        Me.CTextBox10 = New System.Windows.Forms.TextBox()
-        Me.CTextBox09 = New System.Windows.Forms.TextBox()
-        Me.CTextBox08 = New System.Windows.Forms.TextBox()
-        Me.CTextBox07 = New System.Windows.Forms.TextBox()
-        Me.CTextBox06 = New System.Windows.Forms.TextBox()
-        Me.RaceInfoC05 = New System.Windows.Forms.TextBox()
-        Me.RaceInfoC04 = New System.Windows.Forms.TextBox()
-        Me.RaceInfoC03 = New System.Windows.Forms.TextBox()
-        Me.RaceInfoC02 = New System.Windows.Forms.TextBox()
-        Me.RaceInfoC01 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC12 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC11 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC10 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC09 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC08 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC07 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC06 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC05 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC04 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC03 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC02 = New System.Windows.Forms.TextBox()
+        Me.TextBoxC01 = New System.Windows.Forms.TextBox()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.TextBox_Cnt = New System.Windows.Forms.TextBox()
         Me.AxJVLink1 = New AxJVDTLabLib.AxJVLink()
@@ -1079,125 +1079,125 @@ Partial Class Form1
         Me.ButtonCT01.Text = "単"
         Me.ButtonCT01.UseVisualStyleBackColor = True
         '
-        'CTextBox12
+        'TextBoxC12
         '
-        Me.CTextBox12.BackColor = System.Drawing.Color.White
-        Me.CTextBox12.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox12.Location = New System.Drawing.Point(573, 468)
-        Me.CTextBox12.Name = "CTextBox12"
-        Me.CTextBox12.ReadOnly = True
-        Me.CTextBox12.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox12.TabIndex = 181
+        Me.TextBoxC12.BackColor = System.Drawing.Color.White
+        Me.TextBoxC12.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC12.Location = New System.Drawing.Point(573, 468)
+        Me.TextBoxC12.Name = "TextBoxC12"
+        Me.TextBoxC12.ReadOnly = True
+        Me.TextBoxC12.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC12.TabIndex = 181
         '
-        'CTextBox11
+        'TextBoxC11
         '
-        Me.CTextBox11.BackColor = System.Drawing.Color.White
-        Me.CTextBox11.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox11.Location = New System.Drawing.Point(573, 435)
-        Me.CTextBox11.Name = "CTextBox11"
-        Me.CTextBox11.ReadOnly = True
-        Me.CTextBox11.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox11.TabIndex = 180
+        Me.TextBoxC11.BackColor = System.Drawing.Color.White
+        Me.TextBoxC11.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC11.Location = New System.Drawing.Point(573, 435)
+        Me.TextBoxC11.Name = "TextBoxC11"
+        Me.TextBoxC11.ReadOnly = True
+        Me.TextBoxC11.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC11.TabIndex = 180
         '
-        'CTextBox10
+        'TextBoxC10
         '
-        Me.CTextBox10.BackColor = System.Drawing.Color.White
-        Me.CTextBox10.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox10.Location = New System.Drawing.Point(573, 398)
-        Me.CTextBox10.Name = "CTextBox10"
-        Me.CTextBox10.ReadOnly = True
-        Me.CTextBox10.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox10.TabIndex = 179
+        Me.TextBoxC10.BackColor = System.Drawing.Color.White
+        Me.TextBoxC10.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC10.Location = New System.Drawing.Point(573, 398)
+        Me.TextBoxC10.Name = "TextBoxC10"
+        Me.TextBoxC10.ReadOnly = True
+        Me.TextBoxC10.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC10.TabIndex = 179
         '
-        'CTextBox09
+        'TextBoxC09
         '
-        Me.CTextBox09.BackColor = System.Drawing.Color.White
-        Me.CTextBox09.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox09.Location = New System.Drawing.Point(573, 365)
-        Me.CTextBox09.Name = "CTextBox09"
-        Me.CTextBox09.ReadOnly = True
-        Me.CTextBox09.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox09.TabIndex = 178
+        Me.TextBoxC09.BackColor = System.Drawing.Color.White
+        Me.TextBoxC09.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC09.Location = New System.Drawing.Point(573, 365)
+        Me.TextBoxC09.Name = "TextBoxC09"
+        Me.TextBoxC09.ReadOnly = True
+        Me.TextBoxC09.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC09.TabIndex = 178
         '
-        'CTextBox08
+        'TextBoxC08
         '
-        Me.CTextBox08.BackColor = System.Drawing.Color.White
-        Me.CTextBox08.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox08.Location = New System.Drawing.Point(573, 330)
-        Me.CTextBox08.Name = "CTextBox08"
-        Me.CTextBox08.ReadOnly = True
-        Me.CTextBox08.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox08.TabIndex = 177
+        Me.TextBoxC08.BackColor = System.Drawing.Color.White
+        Me.TextBoxC08.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC08.Location = New System.Drawing.Point(573, 330)
+        Me.TextBoxC08.Name = "TextBoxC08"
+        Me.TextBoxC08.ReadOnly = True
+        Me.TextBoxC08.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC08.TabIndex = 177
         '
-        'CTextBox07
+        'TextBoxC07
         '
-        Me.CTextBox07.BackColor = System.Drawing.Color.White
-        Me.CTextBox07.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox07.Location = New System.Drawing.Point(573, 297)
-        Me.CTextBox07.Name = "CTextBox07"
-        Me.CTextBox07.ReadOnly = True
-        Me.CTextBox07.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox07.TabIndex = 176
+        Me.TextBoxC07.BackColor = System.Drawing.Color.White
+        Me.TextBoxC07.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC07.Location = New System.Drawing.Point(573, 297)
+        Me.TextBoxC07.Name = "TextBoxC07"
+        Me.TextBoxC07.ReadOnly = True
+        Me.TextBoxC07.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC07.TabIndex = 176
         '
-        'CTextBox06
+        'TextBoxC06
         '
-        Me.CTextBox06.BackColor = System.Drawing.Color.White
-        Me.CTextBox06.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CTextBox06.Location = New System.Drawing.Point(573, 263)
-        Me.CTextBox06.Name = "CTextBox06"
-        Me.CTextBox06.ReadOnly = True
-        Me.CTextBox06.Size = New System.Drawing.Size(166, 23)
-        Me.CTextBox06.TabIndex = 175
+        Me.TextBoxC06.BackColor = System.Drawing.Color.White
+        Me.TextBoxC06.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC06.Location = New System.Drawing.Point(573, 263)
+        Me.TextBoxC06.Name = "TextBoxC06"
+        Me.TextBoxC06.ReadOnly = True
+        Me.TextBoxC06.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC06.TabIndex = 175
         '
-        'RaceInfoC05
+        'TextBoxC05
         '
-        Me.RaceInfoC05.BackColor = System.Drawing.Color.White
-        Me.RaceInfoC05.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RaceInfoC05.Location = New System.Drawing.Point(573, 230)
-        Me.RaceInfoC05.Name = "RaceInfoC05"
-        Me.RaceInfoC05.ReadOnly = True
-        Me.RaceInfoC05.Size = New System.Drawing.Size(166, 23)
-        Me.RaceInfoC05.TabIndex = 174
+        Me.TextBoxC05.BackColor = System.Drawing.Color.White
+        Me.TextBoxC05.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC05.Location = New System.Drawing.Point(573, 230)
+        Me.TextBoxC05.Name = "TextBoxC05"
+        Me.TextBoxC05.ReadOnly = True
+        Me.TextBoxC05.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC05.TabIndex = 174
         '
-        'RaceInfoC04
+        'TextBoxC04
         '
-        Me.RaceInfoC04.BackColor = System.Drawing.Color.White
-        Me.RaceInfoC04.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RaceInfoC04.Location = New System.Drawing.Point(573, 196)
-        Me.RaceInfoC04.Name = "RaceInfoC04"
-        Me.RaceInfoC04.ReadOnly = True
-        Me.RaceInfoC04.Size = New System.Drawing.Size(166, 23)
-        Me.RaceInfoC04.TabIndex = 173
+        Me.TextBoxC04.BackColor = System.Drawing.Color.White
+        Me.TextBoxC04.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC04.Location = New System.Drawing.Point(573, 196)
+        Me.TextBoxC04.Name = "TextBoxC04"
+        Me.TextBoxC04.ReadOnly = True
+        Me.TextBoxC04.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC04.TabIndex = 173
         '
-        'RaceInfoC03
+        'TextBoxC03
         '
-        Me.RaceInfoC03.BackColor = System.Drawing.Color.White
-        Me.RaceInfoC03.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RaceInfoC03.Location = New System.Drawing.Point(573, 163)
-        Me.RaceInfoC03.Name = "RaceInfoC03"
-        Me.RaceInfoC03.ReadOnly = True
-        Me.RaceInfoC03.Size = New System.Drawing.Size(166, 23)
-        Me.RaceInfoC03.TabIndex = 172
+        Me.TextBoxC03.BackColor = System.Drawing.Color.White
+        Me.TextBoxC03.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC03.Location = New System.Drawing.Point(573, 163)
+        Me.TextBoxC03.Name = "TextBoxC03"
+        Me.TextBoxC03.ReadOnly = True
+        Me.TextBoxC03.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC03.TabIndex = 172
         '
-        'RaceInfoC02
+        'TextBoxC02
         '
-        Me.RaceInfoC02.BackColor = System.Drawing.Color.White
-        Me.RaceInfoC02.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RaceInfoC02.Location = New System.Drawing.Point(573, 128)
-        Me.RaceInfoC02.Name = "RaceInfoC02"
-        Me.RaceInfoC02.ReadOnly = True
-        Me.RaceInfoC02.Size = New System.Drawing.Size(166, 23)
-        Me.RaceInfoC02.TabIndex = 171
+        Me.TextBoxC02.BackColor = System.Drawing.Color.White
+        Me.TextBoxC02.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC02.Location = New System.Drawing.Point(573, 128)
+        Me.TextBoxC02.Name = "TextBoxC02"
+        Me.TextBoxC02.ReadOnly = True
+        Me.TextBoxC02.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC02.TabIndex = 171
         '
-        'RaceInfoC01
+        'TextBoxC01
         '
-        Me.RaceInfoC01.BackColor = System.Drawing.Color.White
-        Me.RaceInfoC01.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RaceInfoC01.Location = New System.Drawing.Point(573, 95)
-        Me.RaceInfoC01.Name = "RaceInfoC01"
-        Me.RaceInfoC01.ReadOnly = True
-        Me.RaceInfoC01.Size = New System.Drawing.Size(166, 23)
-        Me.RaceInfoC01.TabIndex = 170
+        Me.TextBoxC01.BackColor = System.Drawing.Color.White
+        Me.TextBoxC01.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.TextBoxC01.Location = New System.Drawing.Point(573, 95)
+        Me.TextBoxC01.Name = "TextBoxC01"
+        Me.TextBoxC01.ReadOnly = True
+        Me.TextBoxC01.Size = New System.Drawing.Size(166, 23)
+        Me.TextBoxC01.TabIndex = 170
         '
         'Timer2
         '
@@ -1256,18 +1256,18 @@ Partial Class Form1
         Me.Controls.Add(Me.ButtonCT02)
         Me.Controls.Add(Me.ButtonCF01)
         Me.Controls.Add(Me.ButtonCT01)
-        Me.Controls.Add(Me.CTextBox12)
-        Me.Controls.Add(Me.CTextBox11)
-        Me.Controls.Add(Me.CTextBox10)
-        Me.Controls.Add(Me.CTextBox09)
-        Me.Controls.Add(Me.CTextBox08)
-        Me.Controls.Add(Me.CTextBox07)
-        Me.Controls.Add(Me.CTextBox06)
-        Me.Controls.Add(Me.RaceInfoC05)
-        Me.Controls.Add(Me.RaceInfoC04)
-        Me.Controls.Add(Me.RaceInfoC03)
-        Me.Controls.Add(Me.RaceInfoC02)
-        Me.Controls.Add(Me.RaceInfoC01)
+        Me.Controls.Add(Me.TextBoxC12)
+        Me.Controls.Add(Me.TextBoxC11)
+        Me.Controls.Add(Me.TextBoxC10)
+        Me.Controls.Add(Me.TextBoxC09)
+        Me.Controls.Add(Me.TextBoxC08)
+        Me.Controls.Add(Me.TextBoxC07)
+        Me.Controls.Add(Me.TextBoxC06)
+        Me.Controls.Add(Me.TextBoxC05)
+        Me.Controls.Add(Me.TextBoxC04)
+        Me.Controls.Add(Me.TextBoxC03)
+        Me.Controls.Add(Me.TextBoxC02)
+        Me.Controls.Add(Me.TextBoxC01)
         Me.Controls.Add(Me.ButtonBF12)
         Me.Controls.Add(Me.ButtonBT12)
         Me.Controls.Add(Me.ButtonBF11)
@@ -1360,4 +1360,114 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents AxJVLink1 As AxJVDTLabLib.AxJVLink
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents ConfigButton As Button
+    Friend WithEvents EndButton As Button
+    Friend WithEvents TextBox_Time As TextBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents ButtonAT01 As Button
+    Friend WithEvents ButtonAF01 As Button
+    Friend WithEvents TextBoxGen As TextBox
+    Friend WithEvents TextBoxA01 As TextBox
+    Friend WithEvents TextBoxA02 As TextBox
+    Friend WithEvents TextBoxA03 As TextBox
+    Friend WithEvents TextBoxA04 As TextBox
+    Friend WithEvents TextBoxA05 As TextBox
+    Friend WithEvents TextBoxA06 As TextBox
+    Friend WithEvents TextBoxA12 As TextBox
+    Friend WithEvents TextBoxA11 As TextBox
+    Friend WithEvents TextBoxA10 As TextBox
+    Friend WithEvents TextBoxA09 As TextBox
+    Friend WithEvents TextBoxA08 As TextBox
+    Friend WithEvents TextBoxA07 As TextBox
+    Friend WithEvents TextBoxB12 As TextBox
+    Friend WithEvents TextBoxB11 As TextBox
+    Friend WithEvents TextBoxB10 As TextBox
+    Friend WithEvents TextBoxB09 As TextBox
+    Friend WithEvents TextBoxB08 As TextBox
+    Friend WithEvents TextBoxB07 As TextBox
+    Friend WithEvents TextBoxB06 As TextBox
+    Friend WithEvents TextBoxB05 As TextBox
+    Friend WithEvents TextBoxB04 As TextBox
+    Friend WithEvents TextBoxB03 As TextBox
+    Friend WithEvents TextBoxB02 As TextBox
+    Friend WithEvents TextBoxB01 As TextBox
+    Friend WithEvents ButtonAF02 As Button
+    Friend WithEvents ButtonAT02 As Button
+    Friend WithEvents ButtonAF03 As Button
+    Friend WithEvents ButtonAT03 As Button
+    Friend WithEvents ButtonAF04 As Button
+    Friend WithEvents ButtonAT04 As Button
+    Friend WithEvents ButtonAF08 As Button
+    Friend WithEvents ButtonAT08 As Button
+    Friend WithEvents ButtonAF07 As Button
+    Friend WithEvents ButtonAT07 As Button
+    Friend WithEvents ButtonAF06 As Button
+    Friend WithEvents ButtonAT06 As Button
+    Friend WithEvents ButtonAF05 As Button
+    Friend WithEvents ButtonAT05 As Button
+    Friend WithEvents ButtonAF12 As Button
+    Friend WithEvents ButtonAT12 As Button
+    Friend WithEvents ButtonAF11 As Button
+    Friend WithEvents ButtonAT11 As Button
+    Friend WithEvents ButtonAF10 As Button
+    Friend WithEvents ButtonAT10 As Button
+    Friend WithEvents ButtonAF09 As Button
+    Friend WithEvents ButtonAT09 As Button
+    Friend WithEvents ButtonBF12 As Button
+    Friend WithEvents ButtonBT12 As Button
+    Friend WithEvents ButtonBF11 As Button
+    Friend WithEvents ButtonBT11 As Button
+    Friend WithEvents ButtonBF10 As Button
+    Friend WithEvents ButtonBT10 As Button
+    Friend WithEvents ButtonBF09 As Button
+    Friend WithEvents ButtonBT09 As Button
+    Friend WithEvents ButtonBF08 As Button
+    Friend WithEvents ButtonBT08 As Button
+    Friend WithEvents ButtonBF07 As Button
+    Friend WithEvents ButtonBT07 As Button
+    Friend WithEvents ButtonBF06 As Button
+    Friend WithEvents ButtonBT06 As Button
+    Friend WithEvents ButtonBF05 As Button
+    Friend WithEvents ButtonBT05 As Button
+    Friend WithEvents ButtonBF04 As Button
+    Friend WithEvents ButtonBT04 As Button
+    Friend WithEvents ButtonBF03 As Button
+    Friend WithEvents ButtonBT03 As Button
+    Friend WithEvents ButtonBF02 As Button
+    Friend WithEvents ButtonBT02 As Button
+    Friend WithEvents ButtonBF01 As Button
+    Friend WithEvents ButtonBT01 As Button
+    Friend WithEvents ButtonCF12 As Button
+    Friend WithEvents ButtonCT12 As Button
+    Friend WithEvents ButtonCF11 As Button
+    Friend WithEvents ButtonCT11 As Button
+    Friend WithEvents ButtonCF10 As Button
+    Friend WithEvents ButtonCT10 As Button
+    Friend WithEvents ButtonCF09 As Button
+    Friend WithEvents ButtonCT09 As Button
+    Friend WithEvents ButtonCF08 As Button
+    Friend WithEvents ButtonCT08 As Button
+    Friend WithEvents ButtonCF07 As Button
+    Friend WithEvents ButtonCT07 As Button
+    Friend WithEvents ButtonCF06 As Button
+    Friend WithEvents ButtonCT06 As Button
+    Friend WithEvents ButtonCF05 As Button
+    Friend WithEvents ButtonCT05 As Button
+    Friend WithEvents ButtonCF04 As Button
+    Friend WithEvents ButtonCT04 As Button
+    Friend WithEvents ButtonCF03 As Button
+    Friend WithEvents ButtonCT03 As Button
+    Friend WithEvents ButtonCF02 As Button
+    Friend WithEvents ButtonCT02 As Button
+    Friend WithEvents ButtonCF01 As Button
+    Friend WithEvents ButtonCT01 As Button
+    Friend WithEvents TextBoxC12 As TextBox
+    Friend WithEvents TextBoxC11 As TextBox
+    Friend WithEvents TextBoxC10 As TextBox
+    Friend WithEvents TextBoxC09 As TextBox
+    Friend WithEvents TextBoxC08 As TextBox
+    Friend WithEvents TextBoxC07 As TextBox
+    Friend WithEvents TextBoxC06 As TextBox
 End Class

@@ -651,51 +651,51 @@ Partial Public Class Form1
         ButtonBT12.Enabled = False
         ButtonBF12.Enabled = False
 
-        RaceInfoC01.Enabled = False
+        TextBoxC01.Enabled = False
         ButtonCT01.Enabled = False
         ButtonCF01.Enabled = False
 
-        RaceInfoC02.Enabled = False
+        TextBoxC02.Enabled = False
         ButtonCT02.Enabled = False
         ButtonCF02.Enabled = False
 
-        RaceInfoC03.Enabled = False
+        TextBoxC03.Enabled = False
         ButtonCT03.Enabled = False
         ButtonCF03.Enabled = False
 
-        RaceInfoC04.Enabled = False
+        TextBoxC04.Enabled = False
         ButtonCT04.Enabled = False
         ButtonCF04.Enabled = False
 
-        RaceInfoC05.Enabled = False
+        TextBoxC05.Enabled = False
         ButtonCT05.Enabled = False
         ButtonCF05.Enabled = False
 
-        CTextBox06.Enabled = False
+        TextBoxC06.Enabled = False
         ButtonCT06.Enabled = False
         ButtonCF06.Enabled = False
 
-        CTextBox07.Enabled = False
+        TextBoxC07.Enabled = False
         ButtonCT07.Enabled = False
         ButtonCF07.Enabled = False
 
-        CTextBox08.Enabled = False
+        TextBoxC08.Enabled = False
         ButtonCT08.Enabled = False
         ButtonCF08.Enabled = False
 
-        CTextBox09.Enabled = False
+        TextBoxC09.Enabled = False
         ButtonCT09.Enabled = False
         ButtonCF09.Enabled = False
 
-        CTextBox10.Enabled = False
+        TextBoxC10.Enabled = False
         ButtonCT10.Enabled = False
         ButtonCF10.Enabled = False
 
-        CTextBox11.Enabled = False
+        TextBoxC11.Enabled = False
         ButtonCT11.Enabled = False
         ButtonCF11.Enabled = False
 
-        CTextBox12.Enabled = False
+        TextBoxC12.Enabled = False
         ButtonCT12.Enabled = False
         ButtonCF12.Enabled = False
 
@@ -778,41 +778,41 @@ Partial Public Class Form1
                     TextBoxB12.Enabled = True
                     TextBoxB12.Text = s
                 Case 24
-                    RaceInfoC01.Enabled = True
-                    RaceInfoC01.Text = s
+                    TextBoxC01.Enabled = True
+                    TextBoxC01.Text = s
                 Case 25
-                    RaceInfoC02.Enabled = True
-                    RaceInfoC02.Text = s
+                    TextBoxC02.Enabled = True
+                    TextBoxC02.Text = s
                 Case 26
-                    RaceInfoC03.Enabled = True
-                    RaceInfoC03.Text = s
+                    TextBoxC03.Enabled = True
+                    TextBoxC03.Text = s
                 Case 27
-                    RaceInfoC04.Enabled = True
-                    RaceInfoC04.Text = s
+                    TextBoxC04.Enabled = True
+                    TextBoxC04.Text = s
                 Case 28
-                    RaceInfoC05.Enabled = True
-                    RaceInfoC05.Text = s
+                    TextBoxC05.Enabled = True
+                    TextBoxC05.Text = s
                 Case 29
-                    CTextBox06.Enabled = True
-                    CTextBox06.Text = s
+                    TextBoxC06.Enabled = True
+                    TextBoxC06.Text = s
                 Case 30
-                    CTextBox07.Enabled = True
-                    CTextBox07.Text = s
+                    TextBoxC07.Enabled = True
+                    TextBoxC07.Text = s
                 Case 31
-                    CTextBox08.Enabled = True
-                    CTextBox08.Text = s
+                    TextBoxC08.Enabled = True
+                    TextBoxC08.Text = s
                 Case 32
-                    CTextBox09.Enabled = True
-                    CTextBox09.Text = s
+                    TextBoxC09.Enabled = True
+                    TextBoxC09.Text = s
                 Case 33
-                    CTextBox10.Enabled = True
-                    CTextBox10.Text = s
+                    TextBoxC10.Enabled = True
+                    TextBoxC10.Text = s
                 Case 34
-                    CTextBox11.Enabled = True
-                    CTextBox11.Text = s
+                    TextBoxC11.Enabled = True
+                    TextBoxC11.Text = s
                 Case 35
-                    CTextBox12.Enabled = True
-                    CTextBox12.Text = s
+                    TextBoxC12.Enabled = True
+                    TextBoxC12.Text = s
             End Select
         Next
     End Sub

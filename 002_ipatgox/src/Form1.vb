@@ -12,11 +12,11 @@ Partial Public Class Form1
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents RaceInfoC05 As TextBox
-    Friend WithEvents RaceInfoC04 As TextBox
-    Friend WithEvents RaceInfoC03 As TextBox
-    Friend WithEvents RaceInfoC02 As TextBox
-    Friend WithEvents RaceInfoC01 As TextBox
+    Friend WithEvents TextBoxC05 As TextBox
+    Friend WithEvents TextBoxC04 As TextBox
+    Friend WithEvents TextBoxC03 As TextBox
+    Friend WithEvents TextBoxC02 As TextBox
+    Friend WithEvents TextBoxC01 As TextBox
     ''' <summary>
     ''' A second timer runs separately from Timer1, so each has its own interval and Tick handler,
     ''' and stopping one leaves the other running.
