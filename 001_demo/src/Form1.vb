@@ -192,7 +192,7 @@ Public Class Form1
         End If
 
         '投票確認メッセージ
-        If 1 = MsgBox("投票データ【 " & arg1 & " 】" & ControlChars.CrLf & ControlChars.CrLf & _
+        If MsgBoxResult.Ok = MsgBox("投票データ【 " & arg1 & " 】" & ControlChars.CrLf & ControlChars.CrLf & _
                       "投票対象は" & kaisaibi.ToString("dddd") & "です" _
                       & ControlChars.CrLf & ControlChars.CrLf & "投票しますか？" _
                       , MsgBoxStyle.OkCancel) Then

@@ -162,7 +162,7 @@ Partial Public Class Form1
         Dim res As DialogResult
         Dim voterecode As String
         Dim msgstr As String
-        Dim a As Long
+        Dim ret As Long
 
         If Race(rn).Jiku_No = 0 Then
             MsgBox("対象馬がいません")
@@ -180,9 +180,9 @@ Partial Public Class Form1
             ' two-digit horse number, and the amount. A result of 0 from Vote_data is the only one
             ' reported as success.
             voterecode = TodayDateText + "," + common.JoNameToJoEng(Race(rn).JoName) + "," + common.RaceNoCnv(Race(rn).RaceNo) + ",TANSYO,NORMAL,," + Race(rn).Jiku_No.ToString("00") + "," + Vote_Tansyo
-            a = Vote_data(voterecode)
+            ret = Vote_data(voterecode)
 
-            If a = 0 Then
+            If ret = 0 Then
                 MsgBox("投票処理を実行しました")
             Else
                 MsgBox("投票が締め切られたか、または失敗しました")
@@ -219,7 +219,7 @@ Partial Public Class Form1
         Dim res As DialogResult
         Dim voterecode As String
         Dim msgstr As String
-        Dim a As Long
+        Dim ret As Long
 
         ' Unlike the win routine, this message names the race that has no target.
         If Race(rn).Jiku_No = 0 Then
@@ -233,9 +233,9 @@ Partial Public Class Form1
         res = MessageBox.Show(msgstr, "投票確認", MessageBoxButtons.OKCancel)
         If res = DialogResult.OK Then
             voterecode = TodayDateText + "," + common.JoNameToJoEng(Race(rn).JoName) + "," + common.RaceNoCnv(Race(rn).RaceNo) + ",FUKUSYO,NORMAL,," + Race(rn).Jiku_No.ToString("00") + "," + Vote_Fukusyo
-            a = Vote_data(voterecode)
+            ret = Vote_data(voterecode)
 
-            If a = 0 Then
+            If ret = 0 Then
                 MsgBox("投票処理を実行しました")
             Else
                 MsgBox("投票が締め切られたか、または失敗しました")
@@ -342,7 +342,7 @@ Partial Public Class Form1
 
     Private Function Odds_Get(nowdt As DateTime) As Boolean
 
-        Dim first As Integer
+        Dim r As Integer
         Dim ret As Long
         Dim buf As String = ""
         Dim filename As String = ""
@@ -350,17 +350,17 @@ Partial Public Class Form1
         TodayDateText = nowdt.ToString("yyyyMMdd")
 
 
-        For first = 0 To RaceCnt - 1
+        For r = 0 To RaceCnt - 1
 
             ' Only races starting between one minute and two hours from now are polled. A race
             ' inside its last minute or already started is skipped, as is one more than two hours
             ' away.
-            If Race(first).HassouTime.AddMinutes(-1) < DateTime.Now Then
+            If Race(r).HassouTime.AddMinutes(-1) < DateTime.Now Then
                 Continue For
             End If
 
 
-            If Race(first).HassouTime.AddHours(-2) > DateTime.Now Then
+            If Race(r).HassouTime.AddHours(-2) > DateTime.Now Then
                 Continue For
             End If
 
@@ -375,7 +375,7 @@ Partial Public Class Form1
             TimeZanCnt -= 0.5
             '==================================
             ' RT_ODDS API にてオッズの取得ループ
-            ret = AxJVLink1.JVRTOpen("0B31", TodayDateText + JoNameToJocd(Race(first).JoName) + Race(first).RaceNo) ' S + 月日 + JyoCD + RN
+            ret = AxJVLink1.JVRTOpen("0B31", TodayDateText + JoNameToJocd(Race(r).JoName) + Race(r).RaceNo) ' S + 月日 + JyoCD + RN
             k = 0
 
 
@@ -415,13 +415,13 @@ Partial Public Class Form1
             '  単勝オッズと投票数のセットとCfg_Kajoの計算
             ' -------------------------------------------------------------------------------------
 
-            Race(first).Tousu = Integer.Parse(buf.Substring(35, 2))
+            Race(r).Tousu = Integer.Parse(buf.Substring(35, 2))
 
             HappyoTime = buf.Substring(27, 8)
 
-            Hyo_TANSYO(first, buf)
+            Hyo_TANSYO(r, buf)
 
-            Axis(first)
+            Axis(r)
 
         Next
 

@@ -112,19 +112,19 @@ Public Class Form1
     Private Sub statIniRead()
         ' Runs only after the stat call exits with code 0. Each key must hold a whole number, or
         ' Long.Parse throws.
-        Dim i As Integer
+        Dim ret As Integer
         ' The 1024-space buffer gets the value plus a null character, so each read keeps only the
         ' text before the first null. A value longer than 1023 characters is cut short.
-        Dim RtnStr As New String(CChar(" "), 1024)
+        Dim RtnStr As New String(" "c, 1024)
         Dim path As String = Application.StartupPath + "\stat.ini"
 
-        i = GetPrivateProfileString("stat", "bet_dedicated_balance", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("stat", "bet_dedicated_balance", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_bet_dedicated_balance.Text =
             Long.Parse(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))).ToString("#,0")
-        i = GetPrivateProfileString("stat", "settle_possible_balance", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("stat", "settle_possible_balance", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_settle_possible_balance.Text =
             Long.Parse(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))).ToString("#,0")
-        i = GetPrivateProfileString("stat", "bet_balance", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("stat", "bet_balance", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_bet_balance.Text = Long.Parse(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar))).ToString(
             "#,0")
 
@@ -132,22 +132,22 @@ Public Class Form1
 
     Private Sub IniRead()
 
-        Dim i As Integer
+        Dim ret As Integer
         ' Same buffer scheme as statIniRead. A missing key reads as an empty string, so that box
         ' stays blank.
-        Dim RtnStr As New String(CChar(" "), 1024)
+        Dim RtnStr As New String(" "c, 1024)
         Dim path As String = Application.StartupPath + "\demo_umaca.ini"
 
-        i = GetPrivateProfileString("UmacaCard", "CardNo", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("UmacaCard", "CardNo", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_CardNo.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
-        i = GetPrivateProfileString("UmacaCard", "BirthDay", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("UmacaCard", "BirthDay", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_BirthDay.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
 
-        i = GetPrivateProfileString("UmacaCard", "PassNo", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("UmacaCard", "PassNo", Nothing, RtnStr, RtnStr.Length, path)
         TextBox_PassNo.Text = Unprotect(RtnStr.Substring(0, RtnStr.IndexOf(vbNullChar)))
 
         'WIN5オプション指定
-        i = GetPrivateProfileString("VoteFile", "WIN5Option", Nothing, RtnStr, RtnStr.Length, path)
+        ret = GetPrivateProfileString("VoteFile", "WIN5Option", Nothing, RtnStr, RtnStr.Length, path)
 
         ' Matches what Button_End_Click writes, where the Boolean Checked value becomes "True" or
         ' "False". A missing or different value leaves the box unchecked.
@@ -181,16 +181,16 @@ Public Class Form1
 
     Private Sub Button_End_Click(sender As Object, e As EventArgs) Handles Button_End.Click
 
-        Dim i As Integer
+        Dim ret As Integer
         Dim path As String = Application.StartupPath + "\demo_umaca.ini"
 
         ' Settings are saved only here, so closing the form any other way keeps the old file.
-        i = WritePrivateProfileString("UmacaCard", "CardNo", Protect(TextBox_CardNo.Text), path)
-        i = WritePrivateProfileString("UmacaCard", "BirthDay", Protect(TextBox_BirthDay.Text), path)
-        i = WritePrivateProfileString("UmacaCard", "PassNo", Protect(TextBox_PassNo.Text), path)
+        ret = WritePrivateProfileString("UmacaCard", "CardNo", Protect(TextBox_CardNo.Text), path)
+        ret = WritePrivateProfileString("UmacaCard", "BirthDay", Protect(TextBox_BirthDay.Text), path)
+        ret = WritePrivateProfileString("UmacaCard", "PassNo", Protect(TextBox_PassNo.Text), path)
 
         'JRA WIN5オプション
-        i = WritePrivateProfileString("VoteFile", "WIN5Option", CheckBox_WIN5_Option.Checked, path)
+        ret = WritePrivateProfileString("VoteFile", "WIN5Option", CheckBox_WIN5_Option.Checked, path)
 
         Close()
 
